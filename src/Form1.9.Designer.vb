@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents HS4 As C1.Win.C1Input.C1TextBox
+    Friend WithEvents HS3 As C1.Win.C1Input.C1TextBox
+    Friend WithEvents HS2 As C1.Win.C1Input.C1TextBox
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents Afa As C1.Win.C1Input.C1TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Zinsaufwand As C1.Win.C1Input.C1TextBox
+    Friend WithEvents Zinsertrag As C1.Win.C1Input.C1TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents SoliVorjahre As C1.Win.C1Input.C1TextBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Kürzung As C1.Win.C1Input.C1TextBox
+    Friend WithEvents EG As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TABCinhalt As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents combo3 As System.Windows.Forms.ComboBox
+    Friend WithEvents combo2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents EstVErlustvortrag As C1.Win.C1Input.C1TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents KorrSteuern As C1.Win.C1Input.C1TextBox
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents fgEst As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents fg As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents combo4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents combo5 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Zinsenübrige As C1.Win.C1Input.C1TextBox
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents ZinsKap As C1.Win.C1Input.C1TextBox
+    Friend WithEvents WKübrigeKSO As C1.Win.C1Input.C1TextBox
+    Friend WithEvents übrigeKSO As C1.Win.C1Input.C1TextBox
+    Friend WithEvents WKDiv As C1.Win.C1Input.C1TextBox
+    Friend WithEvents DivÜbrige As C1.Win.C1Input.C1TextBox
+    Friend WithEvents DivKap As C1.Win.C1Input.C1TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+End Class
