@@ -171,4 +171,38 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Writes the fields into EG (Eingabedaten) and EG into the case file that öffnen reads back.
+    ''' Without a file name it asks for one first.
+    ''' </summary>
+    Private Sub speichern()
+        abbruch = False
+        If Dateiname = "" Then
+            speichernUnter()
+            Exit Sub
+        End If
+        Try
+            Eingabedaten()
+            EG.SaveGrid(Dateiname, FileFormatEnum.TextComma, FileFlags.AsDisplayed)
+            datenänderung = False
+        Catch ex As Exception
+            TTs.Text = fehlertext
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Asks for the file name, then saves. Cancelling sets abbruch, so Beenden keeps the program open.
+    ''' </summary>
+    Private Sub speichernUnter()
+        SaveFileDialog1.Filter = "(*.KSt)|*.KSt"
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            Dateiname = SaveFileDialog1.FileName
+            Me.Text = "Kapitalgesellschaften" & Programmname & "     " & Dateiname
+            TTs.Text = Dateiname
+            speichern()
+        Else
+            abbruch = True
+        End If
+    End Sub
+
 End Class

@@ -118,6 +118,36 @@ Partial Public Class Form1
 
 
 #Region "Events" 'alle events die nicht in den einzelnen Modulen erfased werden 'Modul Einlesen
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The licence checks decide between full and test version; without a licence file the
+        ' program runs as the test version.
+        Vollversionscheck()
+        modcheck()
+        If Vollversion And Version Then
+            Programmname = ""
+        Else
+            Programmname = " - Testversion"
+        End If
+        HelpProvider1.HelpNamespace = System.IO.Path.Combine(Application.StartupPath, "Hilfe.htm")
+        neu()
+    End Sub
+
+    Private Sub Neu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NeuToolStripMenuItem.Click, ToolStripButtonNeu.Click
+        neu()
+    End Sub
+
+    Private Sub Öffnen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ÖffnenToolStripMenuItem.Click
+        öffnen()
+    End Sub
+
+    Private Sub Speichern_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem.Click, ToolStripButtonSpeichern.Click
+        speichern()
+    End Sub
+
+    Private Sub SpeichernUnter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem1.Click
+        speichernUnter()
+    End Sub
+
     Private Sub TextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Hebesatz.Leave, Gewverlustvortrag.Leave, _
 GesKürzung.Leave, stfrErträge.Leave, nabzBA.Leave, Jahresüberschuss.Leave, GesZinsen.Leave, GesMiete.Leave, Gesgehalt.Leave, _
 GewStVz.Leave, SoliVz.Leave, KöstVorjahre.Leave, KöstVz.Leave, AusschüttungEuro.Leave, AusschüttungProz.Leave, _
