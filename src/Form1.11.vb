@@ -9,7 +9,7 @@ Partial Public Class Form1
         If Betrag Is Nothing Then
             fg(Zeile, Spalte + 1) = Nothing
         Else
-            fg(Zeile, Spalte + 1) = Math.Round(CDbl(Betrag), 2)
+            fg(Zeile, Spalte + 1) = Math.Round(CDbl(Betrag), 2, MidpointRounding.AwayFromZero)
         End If
     End Sub
 
