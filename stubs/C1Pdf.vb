@@ -57,6 +57,7 @@ Namespace C1.C1Pdf
         End Function
 
         Public Sub DrawString(ByVal text As String, ByVal font As Font, ByVal brush As Brush, ByVal rc As RectangleF, Optional ByVal sf As StringFormat = Nothing)
+            If String.IsNullOrEmpty(text) Then Exit Sub
             Dim stil As XFontStyleEx = If(font.Bold, XFontStyleEx.Bold, XFontStyleEx.Regular)
             Dim xf As New XFont(font.Name, font.SizeInPoints, stil)
             Dim farbe As Color = If(TypeOf brush Is SolidBrush, DirectCast(brush, SolidBrush).Color, Color.Black)
