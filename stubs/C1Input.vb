@@ -98,6 +98,12 @@ Namespace C1.Win.C1Input
             MyBase.OnTextChanged(e)
         End Sub
 
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            ' Leaving shows a typed number in the display format again.
+            If Not IsDBNull(mValue) Then Value = mValue
+            MyBase.OnLeave(e)
+        End Sub
+
         Private Function Parse(ByVal v As Object) As Object
             If v Is Nothing OrElse IsDBNull(v) OrElse Trim(CStr(v)) = "" Then
                 If DataType Is GetType(String) Then Return ""

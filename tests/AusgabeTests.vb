@@ -59,7 +59,9 @@ Public Class AusgabeTests
         Dim f = BerechneterFall()
         Dim index1 As Integer = GetType(Form1).GetField("Index1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
         Dim d As New Druckvorschau
+        d.Show()
         d.anzeigen(f.fg, 1, index1, 0)
+        Application.DoEvents()
         Dim tabelle = CType(d.Form2.Document.Body.Children(0), C1.C1Preview.RenderTable)
         For i As Integer = 1 To index1
             Assert.Equal(CStr(f.fg(i, 1)), tabelle.Cells(i, 1).Text)
