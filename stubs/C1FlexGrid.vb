@@ -44,62 +44,57 @@ Namespace C1.Win.C1FlexGrid
         End Property
     End Class
 
+    ''' <summary>What rows and columns share: a size in pixels (-1 the default, 0 hidden) and UserData.</summary>
+    Public MustInherit Class RowCol
+        Friend Grid As C1FlexGrid
+        Private mSize As Integer = -1
+
+        Protected Property Size As Integer
+            Get
+                Return mSize
+            End Get
+            Set(ByVal value As Integer)
+                mSize = value
+                Grid.Neuzeichnen()
+            End Set
+        End Property
+
+        Public Property UserData As Object
+    End Class
+
     Public Class Row
+        Inherits RowCol
         Friend ReadOnly Cells As New Dictionary(Of Integer, Object)
         Friend ReadOnly CellStyles As New Dictionary(Of Integer, CellStyle)
-        Friend Grid As C1FlexGrid
-        Private mHeight As Integer = -1
 
         ''' <summary>Pixels; -1 is the grid's Rows.DefaultSize and 0 hides the row.</summary>
         Public Property Height As Integer
             Get
-                Return mHeight
+                Return Size
             End Get
             Set(ByVal value As Integer)
-                mHeight = value
-                Grid.Neuzeichnen()
+                Size = value
             End Set
-        End Property
-
-        Public Property UserData As Object
-
-        Friend ReadOnly Property HeightDisplay As Integer
-            Get
-                Return If(mHeight < 0, Grid.Rows.DefaultSize, mHeight)
-            End Get
         End Property
     End Class
 
     Public Class Column
-        Friend Grid As C1FlexGrid
-        Friend IsFixed As Boolean
-        Private mWidth As Integer = -1
+        Inherits RowCol
 
         ''' <summary>Pixels; -1 is the default width and 0 hides the column.</summary>
         Public Property Width As Integer
             Get
-                Return mWidth
+                Return Size
             End Get
             Set(ByVal value As Integer)
-                mWidth = value
-                Grid.Neuzeichnen()
+                Size = value
             End Set
-        End Property
-
-        Public Property UserData As Object
-
-        Friend ReadOnly Property WidthDisplay As Integer
-            Get
-                If mWidth >= 0 Then Return mWidth
-                Return If(IsFixed, 20, 90)
-            End Get
         End Property
     End Class
 
-    Public Class RowCollection
-        Private ReadOnly mGrid As C1FlexGrid
-        Private ReadOnly mRows As New List(Of Row)
-        Private mDefaultSize As Integer = 18
+    Public Class RowColCollection(Of T As {RowCol, New})
+        Protected ReadOnly mGrid As C1FlexGrid
+        Private ReadOnly mListe As New List(Of T)
 
         Friend Sub New(ByVal grid As C1FlexGrid)
             mGrid = grid
@@ -107,21 +102,36 @@ Namespace C1.Win.C1FlexGrid
 
         Public Property Count As Integer
             Get
-                Return mRows.Count
+                Return mListe.Count
             End Get
             Set(ByVal value As Integer)
                 If value < 0 Then Throw New ArgumentOutOfRangeException("Count")
-                While mRows.Count > value
-                    mRows.RemoveAt(mRows.Count - 1)
+                While mListe.Count > value
+                    mListe.RemoveAt(mListe.Count - 1)
                 End While
-                While mRows.Count < value
-                    mRows.Add(New Row With {.Grid = mGrid})
+                While mListe.Count < value
+                    mListe.Add(New T With {.Grid = mGrid})
                 End While
                 mGrid.Neuzeichnen()
             End Set
         End Property
 
         Public Property Fixed As Integer = 1
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As T
+            Get
+                Return mListe(index)
+            End Get
+        End Property
+    End Class
+
+    Public Class RowCollection
+        Inherits RowColCollection(Of Row)
+        Private mDefaultSize As Integer = 18
+
+        Friend Sub New(ByVal grid As C1FlexGrid)
+            MyBase.New(grid)
+        End Sub
 
         Public Property DefaultSize As Integer
             Get
@@ -132,56 +142,14 @@ Namespace C1.Win.C1FlexGrid
                 mGrid.Neuzeichnen()
             End Set
         End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As Row
-            Get
-                Return mRows(index)
-            End Get
-        End Property
     End Class
 
     Public Class ColumnCollection
-        Private ReadOnly mGrid As C1FlexGrid
-        Private ReadOnly mCols As New List(Of Column)
-        Private mFixed As Integer = 1
+        Inherits RowColCollection(Of Column)
 
         Friend Sub New(ByVal grid As C1FlexGrid)
-            mGrid = grid
+            MyBase.New(grid)
         End Sub
-
-        Public Property Count As Integer
-            Get
-                Return mCols.Count
-            End Get
-            Set(ByVal value As Integer)
-                If value < 0 Then Throw New ArgumentOutOfRangeException("Count")
-                While mCols.Count > value
-                    mCols.RemoveAt(mCols.Count - 1)
-                End While
-                While mCols.Count < value
-                    mCols.Add(New Column With {.Grid = mGrid, .IsFixed = mCols.Count < mFixed})
-                End While
-                mGrid.Neuzeichnen()
-            End Set
-        End Property
-
-        Public Property Fixed As Integer
-            Get
-                Return mFixed
-            End Get
-            Set(ByVal value As Integer)
-                mFixed = value
-                For i As Integer = 0 To mCols.Count - 1
-                    mCols(i).IsFixed = i < value
-                Next
-            End Set
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As Column
-            Get
-                Return mCols(index)
-            End Get
-        End Property
     End Class
 
     Public Class CellRange
@@ -216,7 +184,7 @@ Namespace C1.Win.C1FlexGrid
         Public ReadOnly Property PrintDocument As New PrintDocument
         Public ReadOnly Property PrintPreviewDialog As New PrintPreviewDialog
         Public Property HeaderFont As Font = New Font("Tahoma", 10, FontStyle.Bold)
-        Public Property FooterFont As Font = New Font("Tahoma", 8)
+        Friend ReadOnly FooterFont As New Font("Tahoma", 8)
     End Class
 
     Public Class C1FlexGrid
@@ -255,8 +223,8 @@ Namespace C1.Win.C1FlexGrid
                 mColumnInfo = value
                 Dim teile() As String = value.Split(","c)
                 If teile.Length >= 2 Then
-                    Cols.Fixed = CInt(teile(1))
                     Cols.Count = CInt(teile(0))
+                    Cols.Fixed = CInt(teile(1))
                 End If
             End Set
         End Property
@@ -296,8 +264,17 @@ Namespace C1.Win.C1FlexGrid
             Return Convert.ToString(Item(row, col), CultureInfo.CurrentCulture)
         End Function
 
-        Friend Function Sichtbar(ByVal row As Integer, ByVal col As Integer) As Boolean
-            Return Rows(row).HeightDisplay > 0 AndAlso Cols(col).WidthDisplay > 0
+        ''' <summary>Shown height of a row: its Height, or Rows.DefaultSize while that is -1.</summary>
+        Friend Function Zeilenhoehe(ByVal row As Integer) As Integer
+            Dim h As Integer = Rows(row).Height
+            Return If(h < 0, Rows.DefaultSize, h)
+        End Function
+
+        ''' <summary>Shown width of a column: its Width, or 20 (fixed) / 90 pixels while that is -1.</summary>
+        Friend Function Spaltenbreite(ByVal col As Integer) As Integer
+            Dim w As Integer = Cols(col).Width
+            If w >= 0 Then Return w
+            Return If(col < Cols.Fixed, 20, 90)
         End Function
 
 #Region "Dateien"
@@ -306,10 +283,10 @@ Namespace C1.Win.C1FlexGrid
             Dim nurSichtbar As Boolean = (flags And FileFlags.AsDisplayed) <> 0
             Dim zeilen As New List(Of Integer), spalten As New List(Of Integer)
             For r As Integer = 0 To Rows.Count - 1
-                If Not nurSichtbar OrElse Rows(r).HeightDisplay > 0 Then zeilen.Add(r)
+                If Not nurSichtbar OrElse Zeilenhoehe(r) > 0 Then zeilen.Add(r)
             Next
             For c As Integer = 0 To Cols.Count - 1
-                If Not nurSichtbar OrElse Cols(c).WidthDisplay > 0 Then spalten.Add(c)
+                If Not nurSichtbar OrElse Spaltenbreite(c) > 0 Then spalten.Add(c)
             Next
             If format = FileFormatEnum.Excel Then
                 Dim book As New C1.C1Excel.C1XLBook
@@ -320,7 +297,7 @@ Namespace C1.Win.C1FlexGrid
                     Next
                 Next
                 For j As Integer = 0 To spalten.Count - 1
-                    sheet.Columns(j).Width = Cols(spalten(j)).WidthDisplay * 15
+                    sheet.Columns(j).Width = Spaltenbreite(spalten(j)) * 15
                 Next
                 book.Save(fileName)
                 Return
@@ -414,7 +391,7 @@ Namespace C1.Win.C1FlexGrid
                 g.DrawString(mFuss, PrintParameters.FooterFont, Brushes.Black, rand.Left, rand.Bottom - h)
             End If
             While mDruckZeile < Rows.Count
-                Dim hoehe As Integer = Rows(mDruckZeile).HeightDisplay
+                Dim hoehe As Integer = Zeilenhoehe(mDruckZeile)
                 If hoehe > 0 Then
                     If y + hoehe > rand.Bottom - 40 AndAlso y > rand.Top + 40 Then
                         e.HasMorePages = True
@@ -422,7 +399,7 @@ Namespace C1.Win.C1FlexGrid
                     End If
                     Dim x As Single = rand.Left
                     For c As Integer = 0 To Cols.Count - 1
-                        Dim breite As Integer = Cols(c).WidthDisplay
+                        Dim breite As Integer = Spaltenbreite(c)
                         If breite > 0 Then
                             Dim zelle As New RectangleF(x, y, breite, hoehe)
                             g.DrawRectangle(Pens.Gray, zelle.X, zelle.Y, zelle.Width, zelle.Height)
@@ -443,10 +420,10 @@ Namespace C1.Win.C1FlexGrid
             Dim breite As Integer = 0, hoehe As Integer = 0
             If Cols Is Nothing OrElse Rows Is Nothing Then Return
             For c As Integer = 0 To Cols.Count - 1
-                breite += Cols(c).WidthDisplay
+                breite += Spaltenbreite(c)
             Next
             For r As Integer = 0 To Rows.Count - 1
-                hoehe += Rows(r).HeightDisplay
+                hoehe += Zeilenhoehe(r)
             Next
             AutoScrollMinSize = New Size(breite, hoehe)
             Invalidate()
@@ -464,11 +441,11 @@ Namespace C1.Win.C1FlexGrid
             Dim g As Graphics = e.Graphics
             Dim y As Integer = AutoScrollPosition.Y
             For r As Integer = 0 To Rows.Count - 1
-                Dim hoehe As Integer = Rows(r).HeightDisplay
+                Dim hoehe As Integer = Zeilenhoehe(r)
                 If hoehe <= 0 Then Continue For
                 Dim x As Integer = AutoScrollPosition.X
                 For c As Integer = 0 To Cols.Count - 1
-                    Dim breite As Integer = Cols(c).WidthDisplay
+                    Dim breite As Integer = Spaltenbreite(c)
                     If breite <= 0 Then Continue For
                     Dim zelle As New Rectangle(x, y, breite, hoehe)
                     Dim farbe As Color = Color.White

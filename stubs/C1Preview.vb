@@ -124,25 +124,27 @@ Namespace C1.C1Preview
             End Get
         End Property
 
-        Friend Function Schrift(ByVal row As Integer, ByVal col As Integer, ByVal standard As Font) As Font
+        ''' <summary>The style of the first column group, then row group, of this cell that sets what gilt asks for.</summary>
+        Private Function Gruppenstil(ByVal row As Integer, ByVal col As Integer, ByVal gilt As Func(Of Style, Boolean)) As Style
             For Each g In mColGroups
-                If g.Enthaelt(col) AndAlso g.Style.Font IsNot Nothing Then Return g.Style.Font
+                If g.Enthaelt(col) AndAlso gilt(g.Style) Then Return g.Style
             Next
             For Each g In mRowGroups
-                If g.Enthaelt(row) AndAlso g.Style.Font IsNot Nothing Then Return g.Style.Font
+                If g.Enthaelt(row) AndAlso gilt(g.Style) Then Return g.Style
             Next
+            Return Nothing
+        End Function
+
+        Friend Function Schrift(ByVal row As Integer, ByVal col As Integer, ByVal standard As Font) As Font
+            Dim st As Style = Gruppenstil(row, col, Function(x) x.Font IsNot Nothing)
+            If st IsNot Nothing Then Return st.Font
             Return If(Style.Font, standard)
         End Function
 
         ''' <summary>A column group's alignment goes before a row group's, then the table's.</summary>
         Friend Function Ausrichtung(ByVal row As Integer, ByVal col As Integer) As AlignHorzEnum
-            For Each g In mColGroups
-                If g.Enthaelt(col) AndAlso g.Style.AlignSet Then Return g.Style.TextAlignHorz
-            Next
-            For Each g In mRowGroups
-                If g.Enthaelt(row) AndAlso g.Style.AlignSet Then Return g.Style.TextAlignHorz
-            Next
-            Return Style.TextAlignHorz
+            Dim st As Style = Gruppenstil(row, col, Function(x) x.AlignSet)
+            Return If(st, Style).TextAlignHorz
         End Function
 
         ''' <summary>Column widths in inches: set widths as they are, the rest share what the table width leaves.</summary>
