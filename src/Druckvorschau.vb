@@ -90,6 +90,7 @@ Public Class Druckvorschau
             Form2.Document = doc
 
         Catch ex As Exception
+            MsgBox("Fehler: " & ex.Message)
         End Try
 
     End Sub

@@ -14,8 +14,8 @@ Public Class ExcelCreator
                 ' Opens the file with the program registered for its extension.
                 System.Diagnostics.Process.Start(dateiname)
             End If
-        Catch
-            MsgBox("Es ist bereits eine Datei mit gleichem Namen geöffnet !")
+        Catch ex As Exception
+            MsgBox("Fehler: " & ex.Message)
             Exit Sub
         End Try
     End Sub

@@ -29,8 +29,8 @@ Partial Public Class Form1
 
 
                 ' Unlike the guarded fields, CByte throws on an empty or non-numeric cell or a
-                ' value above 255. An index beyond the list also throws. The rest of the load is
-                ' then skipped.
+                ' value above 255. An index beyond the list also throws. The load then fails and
+                ' the form starts anew.
                 combo1.SelectedIndex = CByte(EG(1, 2))
 
                 ' An empty cell leaves the field as it is, so values from a previously opened case
@@ -165,8 +165,9 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
-            ' Fields filled before the failure keep their new values. If the failure came after
-            ' the grid loaded, Dateiname and the title already name the new file.
+            ' If the failure came after the grid loaded, Dateiname names the new file and some
+            ' fields hold its values: the form starts anew, so nothing mixed can be saved.
+            If Dateiname = OpenFileDialog1.FileName Then neu()
             TTs.Text = fehlertext
         End Try
     End Sub

@@ -203,6 +203,7 @@ Partial Public Class Form1
             End If
 
         Catch
+            mistake = True
             TTs.Text = fehlertext
         End Try
 

@@ -218,7 +218,7 @@ DivKap.GotFocus, WKübrigeZinsen.GotFocus, Progeinkommen.GotFocus
 
         tk = sender
         If tk.SelectedIndex <> comboindexalt Then
-            If comboindexalt <> Nothing Then 'falls gleich Nothin, dann keine Initialisierungswerte geladen
+            If comboindexalt IsNot Nothing Then 'falls gleich Nothing, dann keine Initialisierungswerte geladen
                 datenänderung = True
                 fg.Visible = False
                 combo5.Visible = False
@@ -413,8 +413,9 @@ DivKap.GotFocus, WKübrigeZinsen.GotFocus, Progeinkommen.GotFocus
     End Sub
 
     Private Sub RückgängigToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RückgängigToolStripMenuItem.Click
-        SendKeys.Send("{end}")
-        SendKeys.Send("{Backspace}")
+        ' The menu's Ctrl+Z reaches this handler instead of the box, so the box undoes its last edit here.
+        Dim feld As TextBoxBase = TryCast(ActiveControl, TextBoxBase)
+        If feld IsNot Nothing Then feld.Undo()
     End Sub
 #End Region
 
@@ -490,6 +491,7 @@ DivKap.GotFocus, WKübrigeZinsen.GotFocus, Progeinkommen.GotFocus
             Me.Cursor = Cursors.Default
 
         Catch exc As Exception
+            Me.Cursor = Cursors.Default
             MsgBox("Fehler: " & exc.Message)
         End Try
 

@@ -69,6 +69,17 @@ Public Class DateiTests
         f.OpenFileDialog1.FileName = datei
         MitDialogen(Sub() f.ÖffnenToolStripMenuItem.PerformClick())
         Assert.Equal(fehlertext, f.TTs.Text)
+        ' A file that fails after some fields were read leaves no mixed case under its name.
+        Dim zeilen = Enumerable.Repeat(",,", 100).ToArray()
+        zeilen(1) = ",,12"
+        zeilen(2) = ",,777"
+        zeilen(78) = ",,x"
+        File.WriteAllLines(datei, zeilen)
+        f.OpenFileDialog1.FileName = datei
+        MitDialogen(Sub() f.ÖffnenToolStripMenuItem.PerformClick())
+        Assert.Equal(fehlertext, f.TTs.Text)
+        Assert.Equal(0.0, CDbl(f.Jahresüberschuss.Value))
+        Assert.Equal("Kapitalgesellschaften - Testversion", f.Text)
         f.Close()
     End Sub
 
@@ -99,6 +110,28 @@ Public Class DateiTests
         Application.DoEvents()
         Assert.False(f.fg.Visible)
         Assert.False(f.combo5.Visible)
+        ' A combo left on another entry than its first one counts as a change as well.
+        Berechne(f)
+        f.TabC.SelectedTab = f.combo2.Parent.Parent
+        f.combo2.Focus()
+        Application.DoEvents()
+        f.combo2.SelectedIndex = 1
+        f.Progeinkommen.Focus()
+        Application.DoEvents()
+        Assert.False(f.fg.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub RückgängigNimmtDieLetzteEingabeZurück()
+        Dim f = Starte()
+        f.Activate()
+        f.Jahresüberschuss.Focus()
+        Application.DoEvents()
+        f.Jahresüberschuss.SelectAll()
+        f.Jahresüberschuss.SelectedText = "12345"
+        f.RückgängigToolStripMenuItem.PerformClick()
+        Assert.Equal("0.00", f.Jahresüberschuss.Text)
         f.Close()
     End Sub
 
