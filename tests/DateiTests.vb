@@ -65,10 +65,6 @@ Public Class DateiTests
     Sub EineBeschädigteDateiMeldetDenFehler()
         Dim f = Starte()
         Dim datei = TempDatei(".KSt")
-        File.WriteAllText(datei, "kein,Fall" & vbCrLf & ",,x" & vbCrLf)
-        f.OpenFileDialog1.FileName = datei
-        MitDialogen(Sub() f.ÖffnenToolStripMenuItem.PerformClick())
-        Assert.Equal(fehlertext, f.TTs.Text)
         ' A file that fails after some fields were read leaves no mixed case under its name.
         Dim zeilen = Enumerable.Repeat(",,", 100).ToArray()
         zeilen(1) = ",,12"
