@@ -406,7 +406,7 @@ Partial Public Class Form1
         CType(Me.AusschüttungEuro, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AusschüttungProz, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Körperschaftsteuerguthaben, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.kÖSTVERLUSTVORTRAG, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KöstVerlustvortrag, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox4.ResumeLayout(False)
         Me.GroupBox4.PerformLayout()
         CType(Me.Hebesatz, System.ComponentModel.ISupportInitialize).EndInit()

@@ -65,7 +65,7 @@ Partial Public Class Form1
             End If
 
             Dim KSt, SoliKSt, KStVerlustabzug, Guthabenrest As Double
-            KöSteuerberechnen(J, Ausschüttung, Jahresüberschuss.Value - GewSt, zvE, kÖSTVERLUSTVORTRAG.Value, Körperschaftsteuerguthaben.Value, KSt, SoliKSt, KStVerlustabzug, Guthabenrest)
+            KöSteuerberechnen(J, Ausschüttung, Jahresüberschuss.Value - GewSt, zvE, KöstVerlustvortrag.Value, Körperschaftsteuerguthaben.Value, KSt, SoliKSt, KStVerlustabzug, Guthabenrest)
             Dim SteuernGesellschaft As Double = KSt + SoliKSt + GewSt
 
             Ergebniszeile(2, 1, "Jahresüberschuss", Jahresüberschuss.Value)

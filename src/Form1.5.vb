@@ -46,7 +46,7 @@ Partial Public Class Form1
                 If EG(10, 2) <> "" Then GesKürzung.Value = EG(10, 2)
                 If EG(11, 2) <> "" Then Gewverlustvortrag.Value = EG(11, 2)
                 If EG(12, 2) <> "" Then Hebesatz.Value = EG(12, 2)
-                If EG(13, 2) <> "" Then kÖSTVERLUSTVORTRAG.Value = EG(13, 2)
+                If EG(13, 2) <> "" Then KöstVerlustvortrag.Value = EG(13, 2)
                 If EG(14, 2) <> "" Then Körperschaftsteuerguthaben.Value = EG(14, 2)
                 If EG(15, 2) <> "" Then AusschüttungProz.Value = EG(15, 2)
                 If EG(16, 2) <> "" Then AusschüttungEuro.Value = EG(16, 2)

@@ -31,7 +31,7 @@ Partial Public Class Form1
             GesKürzung.Value = 0
             Gewverlustvortrag.Value = 0
             Hebesatz.Value = 0
-            kÖSTVERLUSTVORTRAG.Value = 0
+            KöstVerlustvortrag.Value = 0
             Körperschaftsteuerguthaben.Value = 0
             AusschüttungProz.Value = 0
             AusschüttungEuro.Value = 0
@@ -170,7 +170,7 @@ Partial Public Class Form1
             EG(10, 2) = GesKürzung.Value
             EG(11, 2) = Gewverlustvortrag.Value
             EG(12, 2) = Hebesatz.Value
-            EG(13, 2) = kÖSTVERLUSTVORTRAG.Value
+            EG(13, 2) = KöstVerlustvortrag.Value
             EG(14, 2) = Körperschaftsteuerguthaben.Value
             EG(15, 2) = AusschüttungProz.Value
             EG(16, 2) = AusschüttungEuro.Value

@@ -24,7 +24,7 @@ Partial Public Class Form1
             If GesKürzung.Text = "" Then GesKürzung.Value = 0
             If Hebesatz.Text = "" Then Hebesatz.Value = 0
             If Gewverlustvortrag.Text = "" Then Gewverlustvortrag.Value = 0
-            If kÖSTVERLUSTVORTRAG.Text = "" Then kÖSTVERLUSTVORTRAG.Value = 0
+            If KöstVerlustvortrag.Text = "" Then KöstVerlustvortrag.Value = 0
             If Körperschaftsteuerguthaben.Text = "" Then Körperschaftsteuerguthaben.Value = 0
             If AusschüttungProz.Text = "" Then AusschüttungProz.Value = 0
             If AusschüttungEuro.Text = "" Then AusschüttungEuro.Value = 0

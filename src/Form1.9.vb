@@ -151,7 +151,7 @@ Partial Public Class Form1
     Private Sub TextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Hebesatz.Leave, Gewverlustvortrag.Leave, _
 GesKürzung.Leave, stfrErträge.Leave, nabzBA.Leave, Jahresüberschuss.Leave, GesZinsen.Leave, GesMiete.Leave, Gesgehalt.Leave, _
 GewStVz.Leave, SoliVz.Leave, KöstVorjahre.Leave, KöstVz.Leave, AusschüttungEuro.Leave, AusschüttungProz.Leave, _
-Körperschaftsteuerguthaben.Leave, kÖSTVERLUSTVORTRAG.Leave, Bilanzkorrektur.Leave, GewStab2008.Leave, GewStbis2007.Leave, _
+Körperschaftsteuerguthaben.Leave, KöstVerlustvortrag.Leave, Bilanzkorrektur.Leave, GewStab2008.Leave, GewStbis2007.Leave, _
 H1.Leave, Zinsfreibetrag.Leave, H7E.Leave, H6E.Leave, H5E.Leave, H4E.Leave, H3E.Leave, H2E.Leave, H1E.Leave, _
 H7.Leave, H6.Leave, H5.Leave, H4.Leave, H3.Leave, H2.Leave, sonstigeHinzu.Leave, H8E.Leave, K5.Leave, K1E.Leave, _
 K8E.Leave, K7E.Leave, K5E.Leave, K4E.Leave, K3E.Leave, K2E.Leave, K1.Leave, Hebsatzzerlegung.Leave, HS1.Leave, _
@@ -191,7 +191,7 @@ DivKap.Leave, WKübrigeZinsen.Leave, Progeinkommen.Leave
     Private Sub TextBox_gotfocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Hebesatz.GotFocus, Gewverlustvortrag.GotFocus, _
 GesKürzung.GotFocus, stfrErträge.GotFocus, nabzBA.GotFocus, Jahresüberschuss.GotFocus, GesZinsen.GotFocus, GesMiete.GotFocus, Gesgehalt.GotFocus, _
 GewStVz.GotFocus, SoliVz.GotFocus, KöstVorjahre.GotFocus, KöstVz.GotFocus, AusschüttungEuro.GotFocus, AusschüttungProz.GotFocus, _
-Körperschaftsteuerguthaben.GotFocus, kÖSTVERLUSTVORTRAG.GotFocus, Bilanzkorrektur.GotFocus, GewStab2008.GotFocus, GewStbis2007.GotFocus, _
+Körperschaftsteuerguthaben.GotFocus, KöstVerlustvortrag.GotFocus, Bilanzkorrektur.GotFocus, GewStab2008.GotFocus, GewStbis2007.GotFocus, _
 H1.GotFocus, Zinsfreibetrag.GotFocus, H7E.GotFocus, H6E.GotFocus, H5E.GotFocus, H4E.GotFocus, H3E.GotFocus, H2E.GotFocus, H1E.GotFocus, _
 H7.GotFocus, H6.GotFocus, H5.GotFocus, H4.GotFocus, H3.GotFocus, H2.GotFocus, sonstigeHinzu.GotFocus, H8E.GotFocus, K5.GotFocus, K1E.GotFocus, _
 K8E.GotFocus, K7E.GotFocus, K5E.GotFocus, K4E.GotFocus, K3E.GotFocus, K2E.GotFocus, K1.GotFocus, Hebsatzzerlegung.GotFocus, HS1.GotFocus, _

@@ -33,7 +33,7 @@ Partial Class Form1
         Me.groupbox5.Controls.Add(Me.GroupBox6)
         Me.groupbox5.Controls.Add(Me.Label8)
         Me.groupbox5.Controls.Add(Me.Körperschaftsteuerguthaben)
-        Me.groupbox5.Controls.Add(Me.kÖSTVERLUSTVORTRAG)
+        Me.groupbox5.Controls.Add(Me.KöstVerlustvortrag)
         Me.groupbox5.Controls.Add(Me.Label11)
         Me.groupbox5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(29, Byte), Integer), CType(CType(96, Byte), Integer), CType(CType(123, Byte), Integer))
         Me.groupbox5.Location = New System.Drawing.Point(6, 426)
@@ -178,33 +178,33 @@ Partial Class Form1
         Me.Körperschaftsteuerguthaben.Tag = Nothing
         Me.Körperschaftsteuerguthaben.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'kÖSTVERLUSTVORTRAG
+        'KöstVerlustvortrag
         '
-        Me.kÖSTVERLUSTVORTRAG.DataType = GetType(Double)
-        Me.kÖSTVERLUSTVORTRAG.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
-        Me.kÖSTVERLUSTVORTRAG.DisplayFormat.Inherit = CType(((((C1.Win.C1Input.FormatInfoInheritFlags.CustomFormat Or C1.Win.C1Input.FormatInfoInheritFlags.NullText) _
+        Me.KöstVerlustvortrag.DataType = GetType(Double)
+        Me.KöstVerlustvortrag.DisplayFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
+        Me.KöstVerlustvortrag.DisplayFormat.Inherit = CType(((((C1.Win.C1Input.FormatInfoInheritFlags.CustomFormat Or C1.Win.C1Input.FormatInfoInheritFlags.NullText) _
                     Or C1.Win.C1Input.FormatInfoInheritFlags.EmptyAsNull) _
                     Or C1.Win.C1Input.FormatInfoInheritFlags.TrimStart) _
                     Or C1.Win.C1Input.FormatInfoInheritFlags.TrimEnd), C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.kÖSTVERLUSTVORTRAG.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
-        Me.kÖSTVERLUSTVORTRAG.EditFormat.Inherit = CType(((((C1.Win.C1Input.FormatInfoInheritFlags.CustomFormat Or C1.Win.C1Input.FormatInfoInheritFlags.NullText) _
+        Me.KöstVerlustvortrag.EditFormat.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
+        Me.KöstVerlustvortrag.EditFormat.Inherit = CType(((((C1.Win.C1Input.FormatInfoInheritFlags.CustomFormat Or C1.Win.C1Input.FormatInfoInheritFlags.NullText) _
                     Or C1.Win.C1Input.FormatInfoInheritFlags.EmptyAsNull) _
                     Or C1.Win.C1Input.FormatInfoInheritFlags.TrimStart) _
                     Or C1.Win.C1Input.FormatInfoInheritFlags.TrimEnd), C1.Win.C1Input.FormatInfoInheritFlags)
-        Me.kÖSTVERLUSTVORTRAG.EmptyAsNull = True
-        Me.kÖSTVERLUSTVORTRAG.ErrorInfo.ShowErrorMessage = False
-        Me.kÖSTVERLUSTVORTRAG.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.kÖSTVERLUSTVORTRAG.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
-        Me.kÖSTVERLUSTVORTRAG.Location = New System.Drawing.Point(317, 14)
-        Me.kÖSTVERLUSTVORTRAG.MaxLength = 3
-        Me.kÖSTVERLUSTVORTRAG.Name = "kÖSTVERLUSTVORTRAG"
-        Me.kÖSTVERLUSTVORTRAG.NumericInputKeys = CType((((C1.Win.C1Input.NumericInputKeyFlags.F9 Or C1.Win.C1Input.NumericInputKeyFlags.Minus) _
+        Me.KöstVerlustvortrag.EmptyAsNull = True
+        Me.KöstVerlustvortrag.ErrorInfo.ShowErrorMessage = False
+        Me.KöstVerlustvortrag.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KöstVerlustvortrag.FormatType = C1.Win.C1Input.FormatTypeEnum.StandardNumber
+        Me.KöstVerlustvortrag.Location = New System.Drawing.Point(317, 14)
+        Me.KöstVerlustvortrag.MaxLength = 3
+        Me.KöstVerlustvortrag.Name = "KöstVerlustvortrag"
+        Me.KöstVerlustvortrag.NumericInputKeys = CType((((C1.Win.C1Input.NumericInputKeyFlags.F9 Or C1.Win.C1Input.NumericInputKeyFlags.Minus) _
                     Or C1.Win.C1Input.NumericInputKeyFlags.Plus) _
                     Or C1.Win.C1Input.NumericInputKeyFlags.X), C1.Win.C1Input.NumericInputKeyFlags)
-        Me.kÖSTVERLUSTVORTRAG.Size = New System.Drawing.Size(85, 21)
-        Me.kÖSTVERLUSTVORTRAG.TabIndex = 13
-        Me.kÖSTVERLUSTVORTRAG.Tag = Nothing
-        Me.kÖSTVERLUSTVORTRAG.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.KöstVerlustvortrag.Size = New System.Drawing.Size(85, 21)
+        Me.KöstVerlustvortrag.TabIndex = 13
+        Me.KöstVerlustvortrag.Tag = Nothing
+        Me.KöstVerlustvortrag.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label11
         '

@@ -34,11 +34,7 @@ Partial Public Class Form1
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Körperschaftsteuerguthaben As C1.Win.C1Input.C1TextBox
-    ''' <summary>
-    ''' Because case is ignored, references may spell this as KöstVerlustvortrag or any other
-    ''' casing. A search for its uses must ignore case as well.
-    ''' </summary>
-    Friend WithEvents kÖSTVERLUSTVORTRAG As C1.Win.C1Input.C1TextBox
+    Friend WithEvents KöstVerlustvortrag As C1.Win.C1Input.C1TextBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Bilanzkorrektur As C1.Win.C1Input.C1TextBox
     Friend WithEvents Label33 As System.Windows.Forms.Label
