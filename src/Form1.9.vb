@@ -140,11 +140,11 @@ Partial Public Class Form1
         öffnen()
     End Sub
 
-    Private Sub Speichern_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem.Click, ToolStripButtonSpeichern.Click
+    Private Sub Speichern_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpeichernToolStripMenuItem.Click, ToolStripButtonSpeichern.Click
         speichern()
     End Sub
 
-    Private Sub SpeichernUnter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem1.Click
+    Private Sub SpeichernUnter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem.Click
         speichernUnter()
     End Sub
 

@@ -18,7 +18,7 @@ Public Class DateiTests
         f.Progeinkommen.Value = 1000.5
         f.WKDivKap.Value = 33.25
         f.SaveFileDialog1.FileName = datei
-        MitDialogen(Sub() f.SpeichernUnterToolStripMenuItem1.PerformClick())
+        MitDialogen(Sub() f.SpeichernUnterToolStripMenuItem.PerformClick())
         Assert.Contains(datei, f.Text)
 
         f.ToolStripButtonNeu.PerformClick()
