@@ -19,7 +19,7 @@ Partial Class Form1
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripButtonSpeichern As System.Windows.Forms.ToolStripButton
     Friend WithEvents Berechnen As System.Windows.Forms.ToolStripButton
-    Friend WithEvents p As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonDrucken As System.Windows.Forms.ToolStripButton
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents DruckenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -279,7 +279,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub p_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles p.Click
+    Private Sub ToolStripButtonDrucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDrucken.Click
 
         ' Druckformatierung must run first: it sets docname and Fußzeile, which drucken reads for
         ' the header and footer.

@@ -76,7 +76,7 @@ Public Class AusgabeTests
         Dim f = BerechneterFall()
         Dim weitereSeiten As New List(Of Boolean)
         AddHandler f.fg.PrintParameters.PrintDocument.PrintPage, Sub(s, e) weitereSeiten.Add(e.HasMorePages)
-        MitDialogen(Sub() f.p.PerformClick())
+        MitDialogen(Sub() f.ToolStripButtonDrucken.PerformClick())
         Assert.Equal("Kapitalgesellschaften", f.fg.PrintParameters.PrintDocument.DocumentName)
         ' The 17 rows of view 0 fit on the first page.
         Assert.False(weitereSeiten(0))
