@@ -20,7 +20,7 @@ Partial Public Class Form1
         Me.AusschneidenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog()
-        Me.fff = New System.Windows.Forms.StatusStrip()
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.TTs = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
@@ -305,7 +305,7 @@ Partial Public Class Form1
         CType(Me.fgEst, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox15.SuspendLayout()
         CType(Me.fg, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.fff.SuspendLayout()
+        Me.StatusStrip1.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         CType(Me.Jahresüberschuss, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nabzBA, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -554,14 +554,14 @@ Partial Public Class Form1
         Me.PrintDialog1.AllowCurrentPage = True
         Me.PrintDialog1.UseEXDialog = True
         '
-        'fff
+        'StatusStrip1
         '
-        Me.fff.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TTs, Me.ToolStripStatusLabel1})
-        Me.fff.Location = New System.Drawing.Point(0, 679)
-        Me.fff.Name = "fff"
-        Me.fff.Size = New System.Drawing.Size(962, 22)
-        Me.fff.TabIndex = 57
-        Me.fff.Text = "StatusStrip1"
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TTs, Me.ToolStripStatusLabel1})
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 679)
+        Me.StatusStrip1.Name = "StatusStrip1"
+        Me.StatusStrip1.Size = New System.Drawing.Size(962, 22)
+        Me.StatusStrip1.TabIndex = 57
+        Me.StatusStrip1.Text = "StatusStrip1"
         '
         'TTs
         '
