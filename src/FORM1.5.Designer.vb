@@ -502,7 +502,7 @@ Partial Public Class Form1
         CType(Me.HS4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HS3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HS2, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.TABCinhalt.ResumeLayout(False)
+        Me.TabPage3.ResumeLayout(False)
         Me.GroupBox9.ResumeLayout(False)
         Me.GroupBox9.PerformLayout()
         CType(Me.WKDivKap, System.ComponentModel.ISupportInitialize).EndInit()

@@ -181,17 +181,17 @@ Partial Class Form1
         Me.Label80.TabIndex = 45
         Me.Label80.Text = "Gemeinde 1"
         '
-        'TABCinhalt
+        'TabPage3
         '
-        Me.TABCinhalt.Controls.Add(Me.GroupBox9)
-        Me.TABCinhalt.Controls.Add(Me.GroupBox10)
-        Me.TABCinhalt.Location = New System.Drawing.Point(4, 22)
-        Me.TABCinhalt.Name = "TABCinhalt"
-        Me.TABCinhalt.Padding = New System.Windows.Forms.Padding(3)
-        Me.TABCinhalt.Size = New System.Drawing.Size(532, 590)
-        Me.TABCinhalt.TabIndex = 8
-        Me.TABCinhalt.Text = "Privat I"
-        Me.TABCinhalt.UseVisualStyleBackColor = True
+        Me.TabPage3.Controls.Add(Me.GroupBox9)
+        Me.TabPage3.Controls.Add(Me.GroupBox10)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage3.Name = "TabPage3"
+        Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage3.Size = New System.Drawing.Size(532, 590)
+        Me.TabPage3.TabIndex = 8
+        Me.TabPage3.Text = "Privat I"
+        Me.TabPage3.UseVisualStyleBackColor = True
         '
         'GroupBox9
         '
