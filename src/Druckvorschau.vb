@@ -11,7 +11,7 @@ Public Class Druckvorschau
 
         Try
             ' Resets the zoom to 100% on every call.
-            Form2.PreviewPane.ZoomFactor = 1
+            Vorschau.PreviewPane.ZoomFactor = 1
             Dim doc As New C1.C1Preview.C1PrintDocument()
             Dim rt1 As C1.C1Preview.RenderText
             Dim rt As C1.C1Preview.RenderTable
@@ -87,7 +87,7 @@ Public Class Druckvorschau
 
 
             ' This is assigned last, so any exception above leaves the previous preview shown.
-            Form2.Document = doc
+            Vorschau.Document = doc
 
         Catch ex As Exception
             MsgBox("Fehler: " & ex.Message)

@@ -62,7 +62,7 @@ Public Class AusgabeTests
         d.Show()
         d.anzeigen(f.fg, 1, index1, 0)
         Application.DoEvents()
-        Dim tabelle = CType(d.Form2.Document.Body.Children(0), C1.C1Preview.RenderTable)
+        Dim tabelle = CType(d.Vorschau.Document.Body.Children(0), C1.C1Preview.RenderTable)
         For i As Integer = 1 To index1
             Assert.Equal(CStr(f.fg(i, 1)), tabelle.Cells(i, 1).Text)
         Next
