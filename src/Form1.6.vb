@@ -316,7 +316,7 @@ Partial Public Class Form1
             ' The same text serves as the document name and as the page header.
             Kopfzeile = docname
 
-            fg.PrintGrid(Kopfzeile, PrintGridFlags.ShowPreviewDialog, Kopfzeile, CStr(Fußzeile))
+            fg.PrintGrid(Kopfzeile, PrintGridFlags.ShowPreviewDialog, Kopfzeile, Fußzeile)
 
 
         Catch ex As System.Exception
